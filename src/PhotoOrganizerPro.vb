@@ -20,7 +20,7 @@ Public Class PhotoOrganizerPro
             Case "cs"
                 rm = My.Resources.AppStrings.ResourceManager
             Case "en"
-                rm = My.Resources.en.ResourceManager
+                rm = My.Resources.AppStringsBritish.ResourceManager
         End Select
 
         ' ziskani prekladu
@@ -77,9 +77,9 @@ Public Class PhotoOrganizerPro
         info.jazykNastavitBtn.Text = ziskatPreklad("infoLabel7")
         info.chTriditPodslozky.Text = ziskatPreklad("infoLabel8")
         info.text9.Text = ziskatPreklad("infoLabel9")
-        info.rb1.Text = ziskatPreklad("infoLabel10")
-        info.rb2.Text = ziskatPreklad("infoLabel11")
-        info.rb3.Text = ziskatPreklad("infoLabel12")
+        info.NumericMonthsRadio.Text = ziskatPreklad("infoLabel10")
+        info.SystemLanguageRadio.Text = ziskatPreklad("infoLabel11")
+        info.ProgramLanguageRadio.Text = ziskatPreklad("infoLabel12")
         info.text7.Text = ziskatPreklad("infoLabel13")
         info.chDuplicates.Text = ziskatPreklad("infoLabel14")
         info.nazevSouboruNabidka.Items.Clear()
@@ -142,9 +142,9 @@ Public Class PhotoOrganizerPro
         ' they stay locked until RunWorkerCompleted re-enables them. Disabling the button also
         ' keeps RunWorkerAsync from being called while the worker is busy, which would throw.
         info.nazevSouboruNabidka.Enabled = False
-        info.rb1.Enabled = False
-        info.rb2.Enabled = False
-        info.rb3.Enabled = False
+        info.NumericMonthsRadio.Enabled = False
+        info.SystemLanguageRadio.Enabled = False
+        info.ProgramLanguageRadio.Enabled = False
 
         ' Nulují pole se všemi již roztříděnými soubory
         Me.roztrideneSouboryHash = New List(Of String)({})
@@ -379,9 +379,9 @@ Public Class PhotoOrganizerPro
         ' Povolení všech tlačítek aka. konec triditní funkce
         Me.RoztriditFotkyBtn.Enabled = True
         info.nazevSouboruNabidka.Enabled = True
-        info.rb1.Enabled = True
-        info.rb2.Enabled = True
-        info.rb3.Enabled = True
+        info.NumericMonthsRadio.Enabled = True
+        info.SystemLanguageRadio.Enabled = True
+        info.ProgramLanguageRadio.Enabled = True
 
         ' With no files at all, celkem and uspesne are both zero, so the first branch reports a
         ' total of zero.
