@@ -186,8 +186,8 @@ Public Class PhotoOrganizerPro
             ' uspesne is the total minus the rejected ones.
             celkem += 1
             ' New Bitmap throws ArgumentException for files that are not readable images, and
-            ' GetPropertyItem throws it for images without this property id. Both reach the Catch
-            ' below, which lists the file as unsortable.
+            ' GetPropertyItem throws for images without this property id (a plain Exception under
+            ' Mono). Both reach the Catch below, which lists the file as unsortable.
             Using files As Image = New Bitmap(soubor) ' Otevře soubor
                 ' Vzor otevírání souborů - https://msdn.microsoft.com/en-us/library/fp82awbk(v=vs.90).aspx
 
@@ -235,7 +235,7 @@ Public Class PhotoOrganizerPro
                 ' Vytvoření nového názvu souboru na základě hodnot nastavených v infu
                 Dim novyNazev As String
                 If My.Settings.FileName = 1 Then
-                    novyNazev = plnyNazev
+                    novyNazev = nazev
                 ElseIf My.Settings.FileName = 2 Then
                     ' Folders are already split by year and month, so names only carry day and
                     ' time. Two photos taken in the same minute of the same day get the same name
@@ -252,7 +252,7 @@ Public Class PhotoOrganizerPro
                 ElseIf My.Settings.FileName = 6 Then
                     novyNazev = denVytvoreni & "-" & mesicVytvoreni & "-" & rokVytvoreni & " " & hodinyVytvoreni & "-" & minutyVytvoreni & "-" & sekundyVytvoreni
                 Else
-                    novyNazev = plnyNazev
+                    novyNazev = nazev
                 End If
 
                 ' Vytvoření složek, neexistují-li
@@ -305,7 +305,7 @@ Public Class PhotoOrganizerPro
                     End If
                 End If
             End Using
-        Catch ex As ArgumentException
+        Catch ex As Exception
             NelzeRoztridit.Items.Add(ziskatPreklad("UpozorneniZprava3") & soubor & " (error: " & ex.Message & ")") ' Přidá soubor do seznamu, že ho bylo nemožné roztřídit
             neroztrizeno += 1 ' Přičte do proměnné, která políčko neroztrideno zvětší, číslo 1
         End Try
