@@ -70,6 +70,15 @@ Module Ui
         Application.DoEvents()
     End Sub
 
+    ''' <summary>A start in English with the sort settings at one known state, which tests then change.</summary>
+    Sub StartSorting()
+        Start("en")
+        Settings.FileName = 1
+        Settings.MonthsNames = 1
+        Settings.Subfolders = False
+        Settings.CopyDuplicates = False
+    End Sub
+
     ''' <summary>Runs act while a timer waits for a shown form of the given type and hands it to answer.</summary>
     Sub WithDialog(typeName As String, answer As Action(Of Form), act As Action)
         Dim timer As New Windows.Forms.Timer With {.Interval = 50}
