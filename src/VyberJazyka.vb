@@ -24,10 +24,11 @@ Public Class VyberJazyka
 
     ''' <summary>
     ''' Closing without picking a language leaves Language empty, so the main window is closed too.
+    ''' It is disposed, since Mono ignores Close() on a disabled form, as the main one is here.
     ''' </summary>
     Private Sub VyberJazyka_Closed(sender As Object, e As EventArgs) Handles Me.Closed
         If My.Settings.Language = "" Then
-            PhotoOrganizerPro.Close()
+            PhotoOrganizerPro.Dispose()
         End If
     End Sub
 
