@@ -49,6 +49,8 @@ Public NotInheritable Class info
         nazevSouboruNabidka.SelectedIndex = My.Settings.FileName - 1
         ' Načte aktuální nastavení pro zahrnutí podsložek v organizaci fotek.
         If My.Settings.Subfolders = True Then chTriditPodslozky.Checked = True Else chTriditPodslozky.Checked = False
+        ' Checked means that duplicates are not copied.
+        If My.Settings.CopyDuplicates = True Then chDuplicates.Checked = False Else chDuplicates.Checked = True
         ' Načte aktuální nastavení pro zobrazení názvů měsíců v různých jazykových verzích.
         If My.Settings.MonthsNames = 1 Then
             ' Setting Checked here fires the CheckedChanged handlers, which write the same
