@@ -61,14 +61,16 @@ Module Ui
     End Property
 
     ''' <summary>A fresh start of the program: new default forms, then the main form's Load.</summary>
-    Sub Start(language As String)
+    Function Start(language As String) As Global.PhotoOrganizerPro.PhotoOrganizerPro
         App.Forms.PhotoOrganizerPro = Nothing
         App.Forms.info = Nothing
         App.Forms.VyberJazyka = Nothing
         Settings.Language = language
-        MainForm.Show()
+        Dim main = MainForm
+        main.Show()
         Application.DoEvents()
-    End Sub
+        Return main
+    End Function
 
     ''' <summary>A start in English with the sort settings at one known state, which tests then change.</summary>
     Sub StartSorting()
