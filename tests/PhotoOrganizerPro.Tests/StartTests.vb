@@ -3,20 +3,16 @@ Public Class StartTests
     <Fact>
     Sub LoadShowsBothFormsInTheStoredLanguage()
         Ui.Run(Sub()
-                   Ui.Start("en")
-                   Assert.Equal("Sort photos", MainForm.RoztriditFotkyBtn.Text)
-                   Assert.Equal("Info and Settings", MainForm.InfoAnastaveniMenuItem.Text)
-                   Assert.Equal("Photo Organizer Pro - About the program", Info.Text)
-                   Assert.Equal("By program language", Info.ProgramLanguageRadio.Text)
-                   Assert.Equal("Original", Info.nazevSouboruNabidka.Items(0))
-
-                   Ui.Start("cs")
-                   Assert.Equal("Roztřídit fotky", MainForm.RoztriditFotkyBtn.Text)
-                   Assert.Equal("Info a Nastavení", MainForm.InfoAnastaveniMenuItem.Text)
-                   Assert.Equal("Photo Organizer Pro - Informace o programu", Info.Text)
-                   Assert.Equal("Dle jazyka programu", Info.ProgramLanguageRadio.Text)
-                   Assert.Equal("Originální", Info.nazevSouboruNabidka.Items(0))
-                   Assert.False(Picker.Visible)
+                   For Each language In {("en", "Sort photos", "Info and Settings", "About the program", "By program language", "Original"),
+                                         ("cs", "Roztřídit fotky", "Info a Nastavení", "Informace o programu", "Dle jazyka programu", "Originální")}
+                       Ui.Start(language.Item1)
+                       Assert.False(Picker.Visible)
+                       Assert.Equal(language.Item2, MainForm.RoztriditFotkyBtn.Text)
+                       Assert.Equal(language.Item3, MainForm.InfoAnastaveniMenuItem.Text)
+                       Assert.Equal("Photo Organizer Pro - " & language.Item4, Info.Text)
+                       Assert.Equal(language.Item5, Info.ProgramLanguageRadio.Text)
+                       Assert.Equal(language.Item6, Info.nazevSouboruNabidka.Items(0))
+                   Next
                End Sub)
     End Sub
 End Class
