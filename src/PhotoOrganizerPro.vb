@@ -172,7 +172,6 @@ Public Class PhotoOrganizerPro
     Sub TriditSoubor(cilovaSlozka As String, soubor As String)
         ' Získání potřebných údajů ze souboru
         Dim vytvorenoDatum As Integer = 36867
-        Dim plnyNazev As String = Path.GetFileName(soubor)
         Dim nazev As String = Path.GetFileNameWithoutExtension(soubor)
         ' Lower-cased, with .jpeg folded into .jpg, so the same picture type always gets the same
         ' extension in the target.
