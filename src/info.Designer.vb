@@ -153,8 +153,6 @@ Partial Class info
         '
         Me.chTriditPodslozky.AutoSize = True
         Me.chTriditPodslozky.BackColor = System.Drawing.Color.Transparent
-        Me.chTriditPodslozky.Checked = True
-        Me.chTriditPodslozky.CheckState = System.Windows.Forms.CheckState.Checked
         Me.chTriditPodslozky.Font = New System.Drawing.Font("Segoe UI", 9.0!)
         Me.chTriditPodslozky.ForeColor = System.Drawing.Color.Blue
         Me.chTriditPodslozky.Location = New System.Drawing.Point(12, 310)
@@ -250,8 +248,6 @@ Partial Class info
         '
         Me.chDuplicates.AutoSize = True
         Me.chDuplicates.BackColor = System.Drawing.Color.Transparent
-        Me.chDuplicates.Checked = True
-        Me.chDuplicates.CheckState = System.Windows.Forms.CheckState.Checked
         Me.chDuplicates.Font = New System.Drawing.Font("Segoe UI", 9.0!)
         Me.chDuplicates.ForeColor = System.Drawing.Color.Blue
         Me.chDuplicates.Location = New System.Drawing.Point(12, 335)

@@ -105,8 +105,7 @@ Public NotInheritable Class info
     ' Nastaví zahrnutí podsložek při organizaci fotek.
     Private Sub chTriditPodslozky_CheckedChanged(sender As Object, e As EventArgs) Handles chTriditPodslozky.CheckedChanged
 
-        ' This also fires during Load whenever the saved value differs from the designer default
-        ' of checked.
+        ' This also fires during Load when the saved value is True, as the box starts unchecked.
         If chTriditPodslozky.Checked Then
             My.Settings.Subfolders = True
         Else

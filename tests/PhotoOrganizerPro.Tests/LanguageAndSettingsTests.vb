@@ -58,6 +58,31 @@ Public Class LanguageAndSettingsTests
     End Sub
 
     <Fact>
+    Sub UntickedSubfoldersAndDuplicatesBoxesStayUntickedAfterTheWindowClosesAndAtTheNextStart()
+        Ui.Run(Sub()
+                   StartSorting()
+                   Settings.Subfolders = True
+                   MainForm.InfoAnastaveniMenuItem.PerformClick()
+                   Info.chTriditPodslozky.Checked = False
+                   Info.chDuplicates.Checked = False
+                   Info.Close()
+                   Start("en")
+                   Assert.False(Settings.Subfolders)
+                   Assert.True(Settings.CopyDuplicates)
+                   MainForm.InfoAnastaveniMenuItem.PerformClick()
+                   Assert.False(Info.chTriditPodslozky.Checked)
+                   Assert.False(Info.chDuplicates.Checked)
+                   Info.Close()
+
+                   Dim source = NewFolder(), target = NewFolder()
+                   Photo("november.JPEG", source)
+                   Photo("march.jpg", Directory.CreateDirectory(Path.Combine(source, "sub")).FullName)
+                   Sort(source, target)
+                   Assert.Equal({"2022"}, Directory.GetDirectories(target).Select(AddressOf Path.GetFileName))
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub SwitchingTheLanguageRetranslatesBothFormsAndWarnsWhenItIsAlreadySet()
         Ui.Run(Sub()
                    Start("en")
