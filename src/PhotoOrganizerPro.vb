@@ -296,6 +296,7 @@ Public Class PhotoOrganizerPro
                             End If
                         Else
                             System.IO.File.Copy(soubor, cilovaSlozka & "\" & rokVytvoreni & "\" & mesicNazev & "\" & novyNazev & pripona)
+                            Me.SeznamRoztridenych.Items.Add(soubor)
                         End If
                     Else
                         ' V případě, že soubor již s novým názvem existuje, tak přidáme informaci do textboxu

@@ -68,6 +68,7 @@ Public Class SortTests
                    target = NewFolder()
                    Sort(source, target)
                    Assert.Equal({"march-copy.jpg", "march.jpg"}, Files(Path.Combine(target, "2021", "03")).OrderBy(Function(f) f, StringComparer.Ordinal))
+                   Assert.Equal(2, MainForm.SeznamRoztridenych.Items.Count)
                    Assert.Empty(MainForm.NelzeRoztridit.Items)
                End Sub)
     End Sub
