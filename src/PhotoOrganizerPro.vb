@@ -145,6 +145,9 @@ Public Class PhotoOrganizerPro
         info.NumericMonthsRadio.Enabled = False
         info.SystemLanguageRadio.Enabled = False
         info.ProgramLanguageRadio.Enabled = False
+        ' The worker adds to both lists, which the menu item and the language switch clear.
+        Me.VycistitTextovaPoleMenuItem.Enabled = False
+        info.jazykNastavitBtn.Enabled = False
 
         ' Nulují pole se všemi již roztříděnými soubory
         Me.roztrideneSouboryHash = New List(Of String)({})
@@ -382,6 +385,8 @@ Public Class PhotoOrganizerPro
         info.NumericMonthsRadio.Enabled = True
         info.SystemLanguageRadio.Enabled = True
         info.ProgramLanguageRadio.Enabled = True
+        Me.VycistitTextovaPoleMenuItem.Enabled = True
+        info.jazykNastavitBtn.Enabled = True
 
         ' With no files at all, celkem and uspesne are both zero, so the first branch reports a
         ' total of zero.

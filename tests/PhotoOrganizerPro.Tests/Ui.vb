@@ -108,13 +108,14 @@ Module Ui
         Return text
     End Function
 
-    ''' <summary>Runs a sort from the main form, as the pick buttons and the sort button do.</summary>
-    Sub Sort(source As String, target As String)
+    ''' <summary>Runs a sort from the main form, as the pick buttons and the sort button do; whileRunning runs before the run can end.</summary>
+    Sub Sort(source As String, target As String, Optional whileRunning As Action = Nothing)
         MainForm.TextBoxVybratSlozkuSfotkami.Text = source
         MainForm.SlozkaSfotkamiDialog.SelectedPath = source
         MainForm.TextBoxVybratCilovouSlozku.Text = target
         MainForm.CilovaSlozkaDialog.SelectedPath = target
         MainForm.RoztriditFotkyBtn.PerformClick()
+        If whileRunning IsNot Nothing Then whileRunning()
         Dim deadline = DateTime.Now.AddSeconds(30)
         Do While Not MainForm.RoztriditFotkyBtn.Enabled AndAlso DateTime.Now < deadline
             Application.DoEvents()
