@@ -397,6 +397,8 @@ Public Class PhotoOrganizerPro
         Else
             TextBoxInfo.Text = String.Format(ziskatPreklad("UpozorneniZprava8"), uspesne, celkem)
         End If
+        ' A run stopped by an error, such as an unreadable subfolder, shows the count so far and the error instead.
+        If e.Error IsNot Nothing Then TextBoxInfo.Text = ziskatPreklad("UpozorneniZprava5") & uspesne & " (error: " & e.Error.Message & ")"
     End Sub
 
     Private Sub VycistitTextovaPoleToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VycistitTextovaPoleMenuItem.Click

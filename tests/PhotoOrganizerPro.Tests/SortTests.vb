@@ -88,8 +88,17 @@ Public Class SortTests
                    Sort(source, target)
                    Assert.Equal({"march.jpg"}, Files(Path.Combine(target, "2021", "03")))
                    Assert.Equal({"november.jpg"}, Files(Path.Combine(target, "2022", "11")))
+
+                   ' A subfolder named in Windows-1250 cannot be opened under the name listed for it, which stops the run.
+                   mkdir(Text.Encoding.GetEncoding(1250).GetBytes(Path.Combine(source, "Fotky z června") & vbNullChar), &O755)
+                   Sort(source, NewFolder())
+                   Assert.Matches("^Files sorted: [01] \(error: Could not find a part of the path", MainForm.TextBoxInfo.Text)
                End Sub)
     End Sub
+
+    <Runtime.InteropServices.DllImport("libc")>
+    Private Shared Function mkdir(path As Byte(), mode As Integer) As Integer
+    End Function
 
     <Fact>
     Sub MonthFoldersFollowTheMonthStyle()
