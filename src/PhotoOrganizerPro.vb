@@ -281,7 +281,7 @@ Public Class PhotoOrganizerPro
                             ' and format each one as a hexadecimal string. 
                             Dim h As Byte
                             For Each h In hash
-                                sb.Append(String.Format("{0:X1}", h))
+                                sb.Append(String.Format("{0:X2}", h))
                             Next h
 
                             ' Pokud najde hash souboru již v seznamu, přidá ho mezi nepřenesnesené, protože se nejedná o odlišný soubor, pokud najde pouze shodu v názvu, soubor roztřídí
