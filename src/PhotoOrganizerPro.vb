@@ -101,7 +101,7 @@ Public Class PhotoOrganizerPro
     End Function
 
     ' Hlavni funkce na roztrizeni obrazku
-    Private roztrideneSouboryHash As List(Of String) = New List(Of String)({})
+    Private roztrideneSouboryHash As List(Of String) = New List(Of String)
     Dim celkem As Integer
     Dim neroztrizeno As Integer
     Dim uspesne As Integer
@@ -150,7 +150,7 @@ Public Class PhotoOrganizerPro
         info.jazykNastavitBtn.Enabled = False
 
         ' Nulují pole se všemi již roztříděnými soubory
-        Me.roztrideneSouboryHash = New List(Of String)({})
+        Me.roztrideneSouboryHash = New List(Of String)
 
         ' Spustí background worker
         BackgroundWorker.RunWorkerAsync()
