@@ -190,11 +190,11 @@ Public Class PhotoOrganizerPro
             ' New Bitmap throws ArgumentException for files that are not readable images, and
             ' GetPropertyItem throws for images without this property id (a plain Exception under
             ' Mono). Both reach the Catch below, which lists the file as unsortable.
-            Using files As Image = New Bitmap(soubor) ' Otevře soubor
+            Using obrazek As Image = New Bitmap(soubor) ' Otevře soubor
                 ' Vzor otevírání souborů - https://msdn.microsoft.com/en-us/library/fp82awbk(v=vs.90).aspx
 
                 ' Získá datum focení a vytvoření souboru
-                Dim Date1 As String = System.Text.Encoding.ASCII.GetString(files.GetPropertyItem(vytvorenoDatum).Value)
+                Dim Date1 As String = System.Text.Encoding.ASCII.GetString(obrazek.GetPropertyItem(vytvorenoDatum).Value)
 
                 If Date1 Is Nothing Then
                     NelzeRoztridit.Items.Add(ziskatPreklad("UpozorneniZprava1") & soubor)
