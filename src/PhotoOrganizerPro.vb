@@ -277,7 +277,7 @@ Public Class PhotoOrganizerPro
                             Dim hash As Byte() = md5.Hash
                             Dim sb As New StringBuilder
 
-                            ' Step 3, Loop through each byte of the hashed data 
+                            ' Loop through each byte of the hashed data 
                             ' and format each one as a hexadecimal string. 
                             Dim h As Byte
                             For Each h In hash
