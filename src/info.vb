@@ -78,7 +78,7 @@ Public NotInheritable Class info
 
         ' Pokud je vybrán stejný jazyk jako je aktuální, vyhodí to chybovou hlášku.
         If jazykNabidka.SelectedItem = PhotoOrganizerPro.ziskatNazevJazyka(My.Settings.Language) Then
-            MsgBox((PhotoOrganizerPro.ziskatPreklad("UpozorneniZprava10")), vbExclamation)
+            MsgBox(PhotoOrganizerPro.ziskatPreklad("UpozorneniZprava10"), vbExclamation)
             Exit Sub
         Else
             ' Uloží do nastavení nový zvolený jazyk.
@@ -98,7 +98,7 @@ Public NotInheritable Class info
             MsgBox(PhotoOrganizerPro.ziskatPreklad("UpozorneniZprava9") + PhotoOrganizerPro.ziskatNazevJazyka(My.Settings.Language), vbInformation)
             ' Pokud není jazyk programu nainstalovaný, hodí to chybovou hlášku.
         Else
-            MsgBox((PhotoOrganizerPro.ziskatPreklad("UpozorneniZprava11")), vbCritical)
+            MsgBox(PhotoOrganizerPro.ziskatPreklad("UpozorneniZprava11"), vbCritical)
         End If
 
     End Sub
